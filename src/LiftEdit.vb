@@ -97,4 +97,18 @@ Partial Public Class LiftEdit
 
 #End Region
 
+    Public Sub New(ByVal autoID As String, ByVal DataSource As ISHDataSource, ByVal liftmode As ModeEnum, ByVal liegid As String, ByVal PluginManager As ISH.PlugInLib.PlugInManager)
+
+        ' Dieser Aufruf ist für den Designer erforderlich.
+        InitializeComponent()
+
+        ' Fügen Sie Initialisierungen nach dem InitializeComponent()-Aufruf hinzu.
+        m_autoId = CInt(autoID)
+        m_DataSource = DataSource
+        m_liftmode = liftmode
+        m_LiegID = liegid
+        m_PluginManager = PluginManager
+        m_SecPolicy = LROOESecurityProvider.GetInheritedSecPolicy(ProvidedName)
+    End Sub
+
 End Class

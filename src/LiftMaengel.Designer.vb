@@ -38,7 +38,7 @@ Partial Class LiftMaengel
         Me.cmdExit = New System.Windows.Forms.Button()
         Me.cmdSave = New System.Windows.Forms.Button()
         Me.Panel1 = New System.Windows.Forms.Panel()
-        Me.dgMaengel = New TORTERIO.TORTERIO_DataGridView()
+        Me.dgMaengel = New ISH.ISH_DataGridView()
         Me.colAufzugId = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.colDatumZusatz = New CalendarColumn()
         Me.Art = New System.Windows.Forms.DataGridViewComboBoxColumn()
@@ -111,7 +111,7 @@ Partial Class LiftMaengel
         '
         Me.Panel2.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Panel2.BackColor = TORTERIO.TORTERIO_Theming.Theming.CurrentTheme.AccentColor
+        Me.Panel2.BackColor = ISH.ISH_Theming.Theming.CurrentTheme.AccentColor
         Me.TableLayoutPanel1.SetColumnSpan(Me.Panel2, 3)
         Me.Panel2.Location = New System.Drawing.Point(3, 33)
         Me.Panel2.Name = "Panel2"
@@ -189,7 +189,7 @@ Partial Class LiftMaengel
         '
         Me.Panel1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Panel1.BackColor = TORTERIO.TORTERIO_Theming.Theming.CurrentTheme.AccentColor
+        Me.Panel1.BackColor = ISH.ISH_Theming.Theming.CurrentTheme.AccentColor
         Me.TableLayoutPanel1.SetColumnSpan(Me.Panel1, 3)
         Me.Panel1.Location = New System.Drawing.Point(3, 524)
         Me.Panel1.Name = "Panel1"
@@ -419,7 +419,7 @@ Partial Class LiftMaengel
     End Sub
 
     Friend WithEvents TableLayoutPanel1 As TableLayoutPanel
-    Friend WithEvents dgMaengel As TORTERIO.TORTERIO_DataGridView
+    Friend WithEvents dgMaengel As ISH.ISH_DataGridView
     Friend WithEvents Panel2 As Panel
     Friend WithEvents Label10 As Label
     Friend WithEvents cmdExit As Button

@@ -1,9 +1,9 @@
-Imports TORTERIO.XMLStructure
-Imports DRARALIOSecure
+Imports ISH.XMLStructure
+Imports ISH.BLL
 
 Public Class LiftMaengel
-    Dim m_DataSource As TORTERIODataSource
-    Dim m_SecPolicy As DRARALIOSecurityPolicy
+    Dim m_DataSource As ISHDataSource
+    Dim m_SecPolicy As LROOESecurityPolicy
     Public Const ProvidedName As String = "Aufzugsmanagement"
     Dim m_autoId As Integer
     Public Const DateTimeFormatStr As String = "dd-MM-yyyy"
@@ -16,7 +16,7 @@ Public Class LiftMaengel
     Dim m_AllowWrite As Boolean = False
 
 
-    Public Sub New(ByVal DataSource As TORTERIODataSource, ByVal autoID As Integer, ByVal AllowWrite As Boolean, ByVal liegid As String, ByVal ObjId As String, ByVal LiftId As String, ByVal lieginfo As String)
+    Public Sub New(ByVal DataSource As ISHDataSource, ByVal autoID As Integer, ByVal AllowWrite As Boolean, ByVal liegid As String, ByVal ObjId As String, ByVal LiftId As String, ByVal lieginfo As String)
 
         ' Dieser Aufruf ist für den Designer erforderlich.
         InitializeComponent()
@@ -37,7 +37,7 @@ Public Class LiftMaengel
     ''' <summary>
     ''' This also takes the factory number that is added to the appointment title.
     ''' </summary>
-    Public Sub New(ByVal DataSource As TORTERIODataSource, ByVal autoID As Integer, ByVal AllowWrite As Boolean, ByVal liegid As String, ByVal ObjId As String, ByVal LiftId As String, ByVal lieginfo As String, ByVal Fabriksnummer As String)
+    Public Sub New(ByVal DataSource As ISHDataSource, ByVal autoID As Integer, ByVal AllowWrite As Boolean, ByVal liegid As String, ByVal ObjId As String, ByVal LiftId As String, ByVal lieginfo As String, ByVal Fabriksnummer As String)
 
         ' Dieser Aufruf ist für den Designer erforderlich.
         InitializeComponent()
@@ -255,7 +255,7 @@ Public Class LiftMaengel
     ''' Errors are shown here and not rethrown, so a failing appointment does not stop the caller's
     ''' save loop.
     ''' </summary>
-    Public Shared Sub InsertIntoTFMTermine(ByVal m_datasource As TORTERIODataSource, ByVal ID As Integer, ByVal ErinDate As Date?, ByVal ErledDate As Date?, ByVal DatumZusatz As Date?, ByVal Tername As String, ByVal TerBeschreibung As String _
+    Public Shared Sub InsertIntoTFMTermine(ByVal m_datasource As ISHDataSource, ByVal ID As Integer, ByVal ErinDate As Date?, ByVal ErledDate As Date?, ByVal DatumZusatz As Date?, ByVal Tername As String, ByVal TerBeschreibung As String _
                           , ByVal TerKategorie As String, ByVal Bereich As String, ByVal LiegID As String, ByVal Abgeschlossen As Boolean, Optional ByVal FabrNr As String = "")
 
         Try
@@ -266,17 +266,17 @@ Public Class LiftMaengel
             ' Dates become 14-digit yyyyMMddHHmmss strings, or an empty string when absent. VB
             ' string comparison treats Nothing as empty, so the seven-argument constructor adds no
             ' factory number suffix.
-            Dim termin As New TORTERIO.BLL.PM.Parameters.Termin(String.Empty, Tername & If(FabrNr <> String.Empty, " - Fabriksnr.: " & FabrNr, ""), Bereich _
+            Dim termin As New ISH.BLL.PM.Parameters.Termin(String.Empty, Tername & If(FabrNr <> String.Empty, " - Fabriksnr.: " & FabrNr, ""), Bereich _
                                             , "Aufzugmaengel", ID, LiegID, If(ErinDate.HasValue, ErinDate.Value.ToString("yyyyMMddHHmmss"), String.Empty))
 
             termin.ErledigungsDT = If(ErledDate.HasValue, ErledDate.Value.ToString("yyyyMMddHHmmss"), String.Empty)
             termin.Datum1 = If(DatumZusatz.HasValue, DatumZusatz.Value.ToString("yyyyMMddHHmmss"), String.Empty)
 
-            TORTERIO.BLL.FMTerminLayer.HandleTerminEvent(m_datasource, termin, DRARALIOSecurityProvider.CurrentUser.ID)
+            ISH.BLL.FMTerminLayer.HandleTerminEvent(m_datasource, termin, LROOESecurityProvider.CurrentUser.ID)
 
-            TORTERIO.BLL.FMTerminLayer.SaveDates(m_datasource, Bereich, TerKategorie, ID, LiegID _
+            ISH.BLL.FMTerminLayer.SaveDates(m_datasource, Bereich, TerKategorie, ID, LiegID _
                          , ErinDate, DatumZusatz, ErledDate _
-                         , 0, TORTERIO.BLL.FMTerminLayer.IntervalEH.Tag _
+                         , 0, ISH.BLL.FMTerminLayer.IntervalEH.Tag _
                          , Tername, TerBeschreibung)
         Catch ex As Exception
             MsgBox("Fehler beim Speichern der Termine", MsgBoxStyle.Critical)

@@ -1,0 +1,91 @@
+' Stand-in of the host's controls (namespace ISH): the grid, its link column, the quick search box
+' and the colour theme.
+Namespace ISH
+
+    Public Class ISH_DataGridView
+        Inherits DataGridView
+    End Class
+
+    Public Class ISH_LinkColumn
+        Inherits DataGridViewLinkColumn
+    End Class
+
+    ''' <summary>
+    ''' Quick search over a grid: after FilterDelay milliseconds without typing, the rows of the
+    ''' grid's bound table are narrowed to those holding the text in a column not excluded, and the
+    ''' count goes into FilterLabel.
+    ''' </summary>
+    Public Class DataGridFilterBox
+        Inherits UserControl
+
+        Private WithEvents txtFilter As New TextBox
+        Private WithEvents tmrFilter As New Timer
+
+        Public Property Datagrid As DataGridView
+        Public Property ExcludeColumns As String() = New String() {}
+        Public Property FilterLabel As Label
+        Public Property FilterPrefix As String
+        Public Property FilterPrefixOr As Boolean
+        Public Property ManualFilter As String
+        Public Property ManualFilterOr As Boolean
+
+        Public Sub New()
+            txtFilter.Dock = DockStyle.Fill
+            Controls.Add(txtFilter)
+            tmrFilter.Interval = 250
+        End Sub
+
+        Public Property FilterDelay As Integer
+            Get
+                Return tmrFilter.Interval
+            End Get
+            Set(ByVal value As Integer)
+                tmrFilter.Interval = Math.Max(1, value)
+            End Set
+        End Property
+
+        Public Property SetFiltertext As String
+            Get
+                Return txtFilter.Text
+            End Get
+            Set(ByVal value As String)
+                txtFilter.Text = value
+            End Set
+        End Property
+
+        Private Sub txtFilter_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txtFilter.TextChanged
+            tmrFilter.Stop()
+            tmrFilter.Start()
+        End Sub
+
+        Private Sub tmrFilter_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrFilter.Tick
+            tmrFilter.Stop()
+            Dim dt As DataTable = TryCast(Datagrid?.DataSource, DataTable)
+            If dt Is Nothing Then Return
+            Dim text As String = txtFilter.Text.Replace("'", "''").Replace("[", "[[]").Replace("*", "[*]").Replace("%", "[%]")
+            Dim conditions As New List(Of String)
+            If text <> String.Empty Then
+                For Each col As DataColumn In dt.Columns
+                    If Array.IndexOf(ExcludeColumns, col.ColumnName) < 0 Then
+                        conditions.Add("Convert([" & col.ColumnName & "], 'System.String') LIKE '%" & text & "%'")
+                    End If
+                Next
+            End If
+            dt.DefaultView.RowFilter = String.Join(" OR ", conditions)
+            If FilterLabel IsNot Nothing Then FilterLabel.Text = dt.DefaultView.Count & " Einträge gefunden."
+        End Sub
+    End Class
+
+    Namespace ISH_Theming
+        Public Class Theming
+            Public Shared Property CurrentTheme As New Theme
+        End Class
+
+        Public Class Theme
+            Public Property TextColor As Color = Color.Black
+            Public Property AccentColor As Color = Color.SteelBlue
+            Public Property InfoColor As Color = Color.LightYellow
+        End Class
+    End Namespace
+
+End Namespace
