@@ -69,7 +69,7 @@ Public Class LiftMain
     Private Sub InitFilter()
         ' With the ownership button checked, its condition becomes Not Like, so the initial list
         ' excludes entries whose ownership matches "AUFGELASSEN".
-        chkFilEig.Checked = True
+        chkFilEig.CheckState = CheckState.Checked
         cmbEig.Text = "AUFGELASSEN"
 
         ' chkFilter starts unchecked, so setting it raises CheckedChanged. That handler already
@@ -652,7 +652,7 @@ Public Class LiftMain
     ''' there would change m_ReportWindows while this For Each runs over it. The dictionary is
     ''' cleared once after the loop.
     ''' </summary>
-    Private Sub CloseAllReportWindows()
+    Private Sub CloseAllReportWindows() Handles MyBase.PlugInClosing
         Try
             For Each tForm As ISH.BLL.LROOE.FReports In m_ReportWindows.Values
                 tForm.Tag = "IGNORE"
@@ -665,7 +665,7 @@ Public Class LiftMain
         End Try
     End Sub
 
-    Private Sub UpdateReportWindows()
+    Private Sub UpdateReportWindows() Handles MyBase.CurrentSelectionChanged
 
         'Wenn keine Räume dann in der Grafik nach dem Geschoss suchen bzw. nur das Nutzungsgebiet auswählen
         Dim tRoomIds As String = ObjectKeyProvider.GetFloorIds_FromROOMs_SQLIn

@@ -4,6 +4,31 @@ Namespace ISH
 
     Public Class ISH_DataGridView
         Inherits DataGridView
+
+        ''' <summary>
+        ''' Removing a bound row deletes its data row, as the grid does on .NET; Mono's grid would
+        ''' leave the data source as it was.
+        ''' </summary>
+        Protected Overrides Function CreateRowsInstance() As DataGridViewRowCollection
+            Return New BoundRowCollection(Me)
+        End Function
+
+        Private Class BoundRowCollection
+            Inherits DataGridViewRowCollection
+
+            Public Sub New(ByVal grid As DataGridView)
+                MyBase.New(grid)
+            End Sub
+
+            Public Overrides Sub Remove(ByVal row As DataGridViewRow)
+                Dim item As DataRowView = TryCast(row.DataBoundItem, DataRowView)
+                If item Is Nothing Then
+                    MyBase.Remove(row)
+                Else
+                    item.Delete()
+                End If
+            End Sub
+        End Class
     End Class
 
     Public Class ISH_LinkColumn
