@@ -84,7 +84,19 @@ CREATE TABLE t_aufzug (
     fa_telefon varchar(50),
     fa_mobil varchar(50),
     fa_email varchar(100),
-    fa_wartungsintervall varchar(10)
+    fa_wartungsintervall varchar(10),
+    kabine_breite varchar(50),
+    kabine_tiefe varchar(50),
+    modernisierung varchar(4),
+    pruefnr varchar(50),
+    lichtgitter boolean,
+    einzelanlage boolean,
+    lichtvorhang boolean,
+    duplex boolean,
+    schachttueren boolean,
+    kabinentuere boolean,
+    schachttuer_schiebe boolean,
+    kabinentuer_schiebe boolean
 );
 
 CREATE TABLE t_aufzug_wartung (

@@ -236,9 +236,10 @@ Namespace ISH.BLL
                 AcceptButton = cmdOK
             End Sub
 
-            Public ReadOnly Property SelectedPNRs As List(Of String)
+            ''' <summary>The chosen PNRs, separated by ";".</summary>
+            Public ReadOnly Property SelectedPNRs As String
                 Get
-                    Return lstPersons.CheckedIndices.Cast(Of Integer).Select(Function(i) m_Persons.Rows(i)("pnr").ToString).ToList
+                    Return String.Join(";", lstPersons.CheckedIndices.Cast(Of Integer).Select(Function(i) m_Persons.Rows(i)("pnr").ToString))
                 End Get
             End Property
         End Class

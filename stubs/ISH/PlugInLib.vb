@@ -73,6 +73,11 @@ Namespace ISH.PlugInLib
             MessageBox.Show(owner, topic, "Hilfe")
         End Sub
 
+        ''' <summary>The host's document module is not rebuilt: what was asked for is shown.</summary>
+        Public Sub ShowDocuments(ByVal categoryId As Integer, ByVal objectId As Integer)
+            MessageBox.Show("Dokumente der Kategorie " & categoryId & " zum Datensatz " & objectId, "Dokumente")
+        End Sub
+
     End Class
 
 End Namespace
