@@ -1,0 +1,144 @@
+Public Class LiftMaengelTests
+    Implements IDisposable
+
+    Private ReadOnly host As New TestHost
+    Private m_LiftId As Integer
+    Private m_Form As LiftMaengel
+
+    Public Sub New()
+        m_LiftId = TestHost.AddLift("A12345", "BUND", "A12345-001-0001")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        host.Dispose()
+    End Sub
+
+    ''' <summary>Opens the defects of the lift as the editor's "Mängel" button does.</summary>
+    Private Sub OpenDefects()
+        If host.Container Is Nothing Then
+            host.Open()
+            Dim grid = host.Find(Of DataGridView)("dgLift")
+            TestHost.Invoke(grid, "OnCellContentClick", New DataGridViewCellEventArgs(grid.Columns("colLIEGID").Index, 0))
+        End If
+        host.Find(Of Button)("cmdMaengel").PerformClick()
+        m_Form = Application.OpenForms.OfType(Of LiftMaengel).Last
+    End Sub
+
+    Private ReadOnly Property Grid As DataGridView
+        Get
+            Return host.Find(Of DataGridView)("dgMaengel", m_Form)
+        End Get
+    End Property
+
+    Private Function Click(ByVal name As String, ParamArray answers As String()) As List(Of String)
+        Return TestHost.MsgBoxes(Sub() host.Find(Of Button)(name, m_Form).PerformClick(), answers)
+    End Function
+
+    Private Function Add(ByVal remark As String, ParamArray answers As String()) As List(Of String)
+        host.Find(Of TextBox)("tbBemerkung", m_Form).Text = remark
+        Return Click("cmdAdd", answers)
+    End Function
+
+    Private Sub SetCell(ByVal remark As String, ByVal column As String, ByVal value As Object)
+        Dim row = Grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colBemerkung").Value) = remark)
+        Grid.CurrentCell = row.Cells(column)
+        row.Cells(column).Value = value
+        Grid.EndEdit()
+        CType(Grid.BindingContext(Grid.DataSource), CurrencyManager).EndCurrentEdit()
+    End Sub
+
+    <Fact>
+    Public Sub Defects_AddEditSaveAndReopen()
+        OpenDefects()
+        Assert.Equal({"Bitte füllen Sie die Bemerkung aus!"}, Add(""))
+        Assert.Equal({"Speicherung erfolgreich"}, Add("Tür klemmt"))
+        Add("Licht defekt")
+        Assert.Equal(2, Grid.Rows.Count)
+        Assert.False(host.Find(Of Button)("cmdSave", m_Form).Enabled)
+
+        Dim reminder As Date = Today.AddDays(10)
+        SetCell("Tür klemmt", "Art", "Störung")
+        SetCell("Tür klemmt", "colFirma", "Lift AG")
+        SetCell("Tür klemmt", "colKosten", 120.5D)
+        SetCell("Tür klemmt", "colEDatum", reminder)
+        SetCell("Tür klemmt", "colDatumZusatz", #3/1/2026#)
+        SetCell("Licht defekt", "colEDatum", reminder)
+        SetCell("Licht defekt", "colDATUM", #2/1/2026#)
+        SetCell("Licht defekt", "colAbgeschlossen", True)
+        Assert.True(host.Find(Of Button)("cmdSave", m_Form).Enabled)
+        Assert.Equal({"Liste der Mängel wurde aktuallisiert"}, Click("cmdSave"))
+
+        Assert.Equal({"Störung", "Lift AG", 120.5D}, TestHost.Query("select art, firma, kosten from t_aufzug_maengel where bemerkung='Tür klemmt'").Rows(0).ItemArray)
+        Dim termine = TestHost.Query("select m.bemerkung, t.schluessel, t.erinnerungsdt, t.erledigungsdt, t.datum1 from t_fm_termine t join t_aufzug_maengel m on m.id = t.zuid where t.terkategorie = 'Aufzugmaengel' order by 1").Rows
+        Assert.Equal({"Licht defekt", "A12345-001-0001", DBNull.Value, #2/1/2026#, DBNull.Value}, termine(0).ItemArray)
+        Assert.Equal({"Tür klemmt", "A12345-001-0001", reminder, DBNull.Value, #3/1/2026#}, termine(1).ItemArray)
+
+        Assert.Empty(Click("cmdExit"))
+        Assert.False(m_Form.Visible)
+        OpenDefects()
+        Assert.Equal(reminder, Grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colBemerkung").Value) = "Tür klemmt").Cells("colEDatum").Value)
+        Assert.Equal("Licht defekt", Grid.Rows(0).Cells("colBemerkung").Value)
+    End Sub
+
+    <Fact>
+    Public Sub Save_RefusesReminderBeforeTomorrow()
+        OpenDefects()
+        Add("Tür klemmt")
+        SetCell("Tür klemmt", "colEDatum", Today)
+        Dim texts = Click("cmdSave")
+        Assert.Equal({"Bitte korrigieren Sie folgende üngültige Eingaben." & vbNewLine & "Tür klemmt" & vbNewLine & "Erinnerungsdatum kann nicht vor heute gewählt werden."}, texts)
+        Assert.Equal(0L, TestHost.Query("select count(*) from t_fm_termine").Rows(0)(0))
+        Assert.Equal(DBNull.Value, TestHost.Query("select datumerinnerung from t_aufzug_maengel").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub UnsavedChanges_AskOnCloseAndAdd()
+        OpenDefects()
+        Add("Tür klemmt")
+        SetCell("Tür klemmt", "colFirma", "Lift AG")
+
+        Dim question = "Achtung Sie haben einige Werte verändert und wenn Sie jetzt hinzufügen gehen diese Werte verloren!" & vbNewLine & "Wollen Sie diese Werte speichern?"
+        Assert.Equal({question}, Add("Licht defekt", "Cancel"))
+        Assert.Equal(1, Grid.Rows.Count)
+        Assert.Single(Click("cmdExit", "Cancel"))
+        Assert.True(m_Form.Visible)
+        Assert.Equal(DBNull.Value, TestHost.Query("select firma from t_aufzug_maengel").Rows(0)(0))
+
+        Click("cmdExit", "Yes")
+        Assert.True(m_Form.Visible)
+        Assert.Equal("Lift AG", TestHost.Query("select firma from t_aufzug_maengel").Rows(0)(0))
+
+        SetCell("Tür klemmt", "colFirma", "Aufzug GmbH")
+        Add("Licht defekt", "No")
+        Assert.Equal(2, Grid.Rows.Count)
+        SetCell("Tür klemmt", "colFirma", "Aufzug GmbH")
+        Click("cmdExit", "No")
+        Assert.False(m_Form.Visible)
+        Assert.Equal("Lift AG", TestHost.Query("select firma from t_aufzug_maengel where bemerkung='Tür klemmt'").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub DeleteKey_ClearsDateCell()
+        TestHost.Exec("insert into t_aufzug_maengel (aufzugid, bemerkung) values (@p0, 'Tür klemmt')", m_LiftId)
+        OpenDefects()
+        SetCell("Tür klemmt", "colDATUM", #2/1/2026#)
+        Grid.CurrentCell = Grid.Rows(0).Cells("colDATUM")
+        TestHost.Invoke(Grid, "OnKeyDown", New KeyEventArgs(Keys.Delete))
+        Assert.Equal(DBNull.Value, Grid.Rows(0).Cells("colDATUM").Value)
+        Grid.CurrentCell = Grid.Rows(0).Cells("colFirma")
+        Grid.Rows(0).Cells("colFirma").Value = "Lift AG"
+        TestHost.Invoke(Grid, "OnKeyDown", New KeyEventArgs(Keys.Delete))
+        Assert.Equal("Lift AG", Grid.Rows(0).Cells("colFirma").Value)
+    End Sub
+
+    <Fact>
+    Public Sub WithoutWritePermission_ReadOnly()
+        LROOESecurityProvider.Policy = New LROOESecurityPolicy With {.AllowWrite = False}
+        TestHost.Exec("insert into t_aufzug_maengel (aufzugid, bemerkung) values (@p0, 'Tür klemmt')", m_LiftId)
+        OpenDefects()
+        Assert.True(Grid.ReadOnly)
+        Assert.False(host.Find(Of Button)("cmdSave", m_Form).Visible)
+        Assert.False(host.Find(Of Button)("cmdAdd", m_Form).Enabled)
+        Assert.Equal(1, Grid.Rows.Count)
+    End Sub
+End Class
