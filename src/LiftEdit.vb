@@ -159,12 +159,7 @@ Partial Public Class LiftEdit
             cbArtAnlage.Text = ""
 
             If m_liftmode = ModeEnum.bearbeiten Then
-                Dim command As Data.Common.DbCommand = m_DataSource.Connection.CreateCommand
-                command.CommandText = My.Resources.sqlLiftDataEdit
-                command.Parameters.Add(m_DataSource.GetNewParameter("@autoid", m_autoId))
-                m_dt = New DataTable
-                m_DataSource.GetDataAdapter(command).Fill(m_dt)
-                command.Dispose()
+                m_dt = RunQuery(My.Resources.sqlLiftDataEdit, "@autoid", m_autoId)
                 Dim row As DataRow = m_dt.Rows(0)
 
                 For Each field In FieldMap()
@@ -207,12 +202,7 @@ Partial Public Class LiftEdit
     ''' </summary>
     Private Sub FillLiftIds()
         Dim liftId As String = cmbLiftId.Text
-        Dim command As Data.Common.DbCommand = m_DataSource.Connection.CreateCommand
-        command.CommandText = "select rkv_id from t_items_point where left(rkv_id, 6) = @liegid order by rkv_id"
-        command.Parameters.Add(m_DataSource.GetNewParameter("@liegid", txtLiegID.Text))
-        Dim dt As New DataTable
-        m_DataSource.GetDataAdapter(command).Fill(dt)
-        command.Dispose()
+        Dim dt As DataTable = RunQuery("select rkv_id from t_items_point where left(rkv_id, 6) = @liegid order by rkv_id", "@liegid", txtLiegID.Text)
         cmbLiftId.DataSource = dt.Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString).ToList
         cmbLiftId.Text = liftId
     End Sub
@@ -228,15 +218,22 @@ Partial Public Class LiftEdit
     ''' The internal maintenance of the lift: one row per person.
     ''' </summary>
     Private Sub LoadWartung()
+        dgStammdaten.DataSource = RunQuery("select w.datum as ""Datum"", w.pnr as ""PNR"", p.ident as ""Person"", w.betreuung as ""Betreuung"", w.notbefreiung as ""Notbefreiung"" " &
+            "from t_aufzug_wartung w left join t_fms_person p on p.pnr = w.pnr where w.liftid = @liftid order by w.datum, w.pnr", "@liftid", m_autoId)
+    End Sub
+
+    ''' <summary>
+    ''' Runs a query with one parameter.
+    ''' </summary>
+    Private Function RunQuery(ByVal sql As String, ByVal name As String, ByVal value As Object) As DataTable
         Dim command As Data.Common.DbCommand = m_DataSource.Connection.CreateCommand
-        command.CommandText = "select w.datum as ""Datum"", w.pnr as ""PNR"", p.ident as ""Person"", w.betreuung as ""Betreuung"", w.notbefreiung as ""Notbefreiung"" " &
-            "from t_aufzug_wartung w left join t_fms_person p on p.pnr = w.pnr where w.liftid = @liftid order by w.datum, w.pnr"
-        command.Parameters.Add(m_DataSource.GetNewParameter("@liftid", m_autoId))
+        command.CommandText = sql
+        command.Parameters.Add(m_DataSource.GetNewParameter(name, value))
         Dim dt As New DataTable
         m_DataSource.GetDataAdapter(command).Fill(dt)
         command.Dispose()
-        dgStammdaten.DataSource = dt
-    End Sub
+        Return dt
+    End Function
 
     Private Sub lblPersonAdd_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblPersonAdd.LinkClicked
         Try
@@ -244,7 +241,7 @@ Partial Public Class LiftEdit
             If selector.ShowDialog(Me) = DialogResult.OK Then
                 Dim dt As DataTable = CType(dgStammdaten.DataSource, DataTable)
                 For Each pnr As String In selector.SelectedPNRs.Split(New String() {SepPNR}, StringSplitOptions.RemoveEmptyEntries)
-                    Dim person As DataTable = m_DataSource.RunQuery("select ident from t_fms_person where pnr = '" & pnr.Replace("'", "''") & "'")
+                    Dim person As DataTable = RunQuery("select ident from t_fms_person where pnr = @pnr", "@pnr", pnr)
                     dt.Rows.Add(Today, pnr, If(person.Rows.Count > 0, person.Rows(0)(0), DBNull.Value), False, False)
                 Next
             End If
@@ -353,24 +350,15 @@ Partial Public Class LiftEdit
         RaiseEvent editfinalized(Me, New System.EventArgs())
     End Sub
 
-    Private Sub dpickDatBaubewill_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dpickDatBaubewill.ValueChanged
-        txtDatumBaubew.Text = dpickDatBaubewill.Value.ToString(DateTimeFormatStr)
-    End Sub
-
-    Private Sub dpickDatBenutz_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dpickDatBenutz.ValueChanged
-        txtDatumBenuetz.Text = dpickDatBenutz.Value.ToString(DateTimeFormatStr)
-    End Sub
-
-    Private Sub dpPickLetzte_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dpPickLetzte.ValueChanged
-        tbLetztePr.Text = dpPickLetzte.Value.ToString(DateTimeFormatStr)
-    End Sub
-
-    Private Sub dpPickNaechste_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dpPickNaechste.ValueChanged
-        tbNaechstePr.Text = dpPickNaechste.Value.ToString(DateTimeFormatStr)
-    End Sub
-
-    Private Sub dpPickErinnerung_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dpPickErinnerung.ValueChanged
-        tbErinnerung.Text = dpPickErinnerung.Value.ToString(DateTimeFormatStr)
+    ''' <summary>
+    ''' Each date picker fills the date box beside it.
+    ''' </summary>
+    Private Sub DatePicker_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dpickDatBaubewill.ValueChanged, dpickDatBenutz.ValueChanged,
+        dpPickLetzte.ValueChanged, dpPickNaechste.ValueChanged, dpPickErinnerung.ValueChanged
+        Dim dateBoxes As New Dictionary(Of DateTimePicker, TextBox) From {
+            {dpickDatBaubewill, txtDatumBaubew}, {dpickDatBenutz, txtDatumBenuetz}, {dpPickLetzte, tbLetztePr},
+            {dpPickNaechste, tbNaechstePr}, {dpPickErinnerung, tbErinnerung}}
+        dateBoxes(CType(sender, DateTimePicker)).Text = CType(sender, DateTimePicker).Value.ToString(DateTimeFormatStr)
     End Sub
 
     ''' <summary>
