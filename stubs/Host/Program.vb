@@ -28,7 +28,7 @@ Public Module Program
         XMLProject.ActiveProject = New XMLProject
         XMLProject.ActiveProject.AddDataSource(dataSource, New ISHDataSource(connectionString))
 
-        Dim container As New Form With {.Text = GarlaRen.LiftMain.ProvidedName, .Size = New Size(1000, 560)}
+        Dim container As New Form With {.Text = GarlaRen.LiftMain.ProvidedName, .Size = New Size(1200, 700)}
         Dim menu As New MenuStrip
         container.Controls.Add(menu)
         container.MainMenuStrip = menu
