@@ -36,7 +36,7 @@ Public Class LiftEditTests
     Public Sub Edit_LoadChangeSaveFinish()
         Dim id = TestHost.AddLift("A12345", "BUND", "A12345-001-0001")
         TestHost.Exec("insert into t_items_point values ('A12345-001-0001'), ('A12345-001-0002'), ('B99999-001-0001')")
-        TestHost.Exec("update t_aufzug set haltestellen=4, datum_baubew='2020-03-05', duplex=true, schachttuer_schiebe=false where auto_id=@p0", id)
+        TestHost.Exec("update t_aufzug set eigentuemer='Stadt', haltestellen=4, datum_baubew='2020-03-05', duplex=true, schachttuer_schiebe=false where auto_id=@p0", id)
         host.Open()
         OpenLift(0)
 
@@ -51,6 +51,9 @@ Public Class LiftEditTests
         Dim cmbLiftId = Field(Of ComboBox)("cmbLiftId")
         Assert.Equal("A12345-001-0001", cmbLiftId.Text)
         Assert.Equal(2, cmbLiftId.Items.Count)
+        Assert.Equal({"Personenaufzug"}, Field(Of ComboBox)("cbArtAnlage").Items.Cast(Of String))
+        Assert.Equal({"Stadt"}, Field(Of ComboBox)("cbEigentuemer").Items.Cast(Of String))
+        Assert.Equal("Stadt", Field(Of ComboBox)("cbEigentuemer").Text)
 
         Field(Of ComboBox)("cbArtAnlage").Text = "Lastenaufzug"
         Field(Of RadioButton)("radKabineRolltor").Checked = True

@@ -5,22 +5,16 @@ Namespace ISH.PlugInLib
     <AttributeUsage(AttributeTargets.Class)>
     Public Class PlugInInfo
         Inherits Attribute
-        Public ReadOnly Name As String
-        Public ReadOnly Description As String
 
         Public Sub New(ByVal name As String, ByVal visible As Boolean, ByVal description As String, ByVal admin As Boolean, ByVal group As String, ByVal enabled As Boolean)
-            Me.Name = name
-            Me.Description = description
         End Sub
     End Class
 
     <AttributeUsage(AttributeTargets.Class)>
     Public Class SecurityInfo
         Inherits Attribute
-        Public ReadOnly Name As String
 
         Public Sub New(ByVal name As String)
-            Me.Name = name
         End Sub
     End Class
 
