@@ -76,15 +76,30 @@ Public Class LiftMainTests
         Assert.StartsWith("1 ", host.Find(Of Label)("lblFilterCount").Text)
     End Sub
 
+    ''' <summary>Right-clicks a cell as the mouse does; returns the menu that opens.</summary>
+    Private Function RightClick(ByVal column As String, ByVal row As Integer) As ContextMenuStrip
+        Dim cell = Grid.GetCellDisplayRectangle(Grid.Columns(column).Index, row, False)
+        TestHost.MouseClick(Grid, New Point(cell.X + cell.Width \ 2, cell.Y + cell.Height \ 2), MouseButtons.Right)
+        Return {Grid.ContextMenuStrip, Grid.Columns("colSelect").ContextMenuStrip}.Single(Function(m) m.Visible)
+    End Function
+
+    Private Sub ClickItem(ByVal menu As ContextMenuStrip, ByVal item As String)
+        Dim bounds = menu.Items(item).Bounds
+        TestHost.MouseClick(menu, New Point(bounds.X + bounds.Width \ 2, bounds.Y + bounds.Height \ 2), MouseButtons.Left)
+    End Sub
+
     <Fact>
-    Public Sub SelectAllAndNone()
+    Public Sub SelectAllAndNone_FromCheckColumnMenu()
         Lifts("BUND", "LAND")
         host.Open()
-        Dim menu As ContextMenuStrip = Grid.Columns("colSelect").ContextMenuStrip
-        TestHost.Invoke(menu, "OnItemClicked", New ToolStripItemClickedEventArgs(menu.Items("mnuSelectAll")))
+        Dim menu = RightClick("colSelect", 1)
+        Assert.Same(Grid.Columns("colSelect").ContextMenuStrip, menu)
+        Assert.False(CBool(Grid.Rows(1).Cells("colSelect").EditedFormattedValue))
+        ClickItem(menu, "mnuSelectAll")
         Assert.All(Grid.Rows.Cast(Of DataGridViewRow), Sub(r) Assert.True(CBool(r.Cells("colSelect").Value)))
-        TestHost.Invoke(menu, "OnItemClicked", New ToolStripItemClickedEventArgs(menu.Items("mnuDeselectAll")))
+        ClickItem(RightClick("colSelect", 0), "mnuDeselectAll")
         Assert.All(Grid.Rows.Cast(Of DataGridViewRow), Sub(r) Assert.False(CBool(r.Cells("colSelect").Value)))
+        Assert.Same(Grid.ContextMenuStrip, RightClick("colLiftID", 0))
     End Sub
 
     Private Function ClickCell(ByVal column As String, ByVal row As Integer, ParamArray answers As String()) As List(Of String)

@@ -13,6 +13,43 @@ Namespace ISH
             Return New BoundRowCollection(Me)
         End Function
 
+        ''' <summary>
+        ''' A right click on a data cell opens the cell's menu (cell, row, column, then grid), as the
+        ''' grid does on .NET; Mono's grid would open only its own.
+        ''' </summary>
+        Protected Overrides Sub WndProc(ByRef m As Message)
+            Const WM_CONTEXTMENU As Integer = &H7B
+            If m.Msg = WM_CONTEXTMENU Then
+                Dim lParam As Integer = m.LParam.ToInt32
+                Dim pt As Point = PointToClient(New Point(CShort(lParam And &HFFFF), CShort(lParam >> 16)))
+                Dim hit As HitTestInfo = HitTest(pt.X, pt.Y)
+                If hit.Type = DataGridViewHitTestType.Cell Then
+                    Dim menu As ContextMenuStrip = Rows(hit.RowIndex).Cells(hit.ColumnIndex).GetInheritedContextMenuStrip(hit.RowIndex)
+                    If menu IsNot Nothing Then
+                        menu.Show(Me, pt)
+                        Return
+                    End If
+                End If
+            End If
+            MyBase.WndProc(m)
+        End Sub
+
+        Private m_MouseButton As MouseButtons = MouseButtons.Left
+
+        ''' <summary>
+        ''' A cell's content is clicked with the left button only, as on .NET; Mono's grid would take the
+        ''' right click that opens a menu for a click too (a check box toggled, a link followed).
+        ''' </summary>
+        Protected Overrides Sub OnMouseClick(ByVal e As MouseEventArgs)
+            m_MouseButton = e.Button
+            MyBase.OnMouseClick(e)
+            m_MouseButton = MouseButtons.Left
+        End Sub
+
+        Protected Overrides Sub OnCellContentClick(ByVal e As DataGridViewCellEventArgs)
+            If m_MouseButton = MouseButtons.Left Then MyBase.OnCellContentClick(e)
+        End Sub
+
         Private Class BoundRowCollection
             Inherits DataGridViewRowCollection
 
