@@ -61,8 +61,12 @@ Public Class CalendarCell
        Object, ByVal dataGridViewCellStyle As  _
        DataGridViewCellStyle)
 
-        MyBase.InitializeEditingControl(rowIndex, _
-          initialFormattedValue, dataGridViewCellStyle)
+        ' Mono's text box cell would put a text box of its own into the grid in place of the picker,
+        ' which its grid has already added.
+        If Type.GetType("Mono.Runtime") Is Nothing Then
+            MyBase.InitializeEditingControl(rowIndex, _
+              initialFormattedValue, dataGridViewCellStyle)
+        End If
 
         ' The grid creates or reuses one editing control of the type that EditType returns, so
         ' this cast holds while EditType returns CalendarEditingControl.

@@ -47,6 +47,20 @@ Public Class LiftMaengelTests
         CType(Grid.BindingContext(Grid.DataSource), CurrencyManager).EndCurrentEdit()
     End Sub
 
+    Private Sub ClickCell(ByVal remark As String, ByVal column As String)
+        Dim row = Grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colBemerkung").Value) = remark)
+        Dim bounds = Grid.GetCellDisplayRectangle(Grid.Columns(column).Index, row.Index, False)
+        TestHost.MouseClick(Grid, New Point(bounds.X + bounds.Width \ 2, bounds.Y + bounds.Height \ 2), MouseButtons.Left)
+    End Sub
+
+    ''' <summary>Picks a date as the user does: the cell clicked, clicked again for the picker, then another row clicked.</summary>
+    Private Sub PickDate(ByVal remark As String, ByVal column As String, ByVal value As Date, ByVal otherRemark As String)
+        ClickCell(remark, column)
+        ClickCell(remark, column)
+        CType(Grid.EditingControl, DateTimePicker).Value = value
+        ClickCell(otherRemark, "colFirma")
+    End Sub
+
     <Fact>
     Public Sub Defects_AddEditSaveAndReopen()
         OpenDefects()
@@ -57,11 +71,12 @@ Public Class LiftMaengelTests
         Assert.False(host.Find(Of Button)("cmdSave", m_Form).Enabled)
 
         Dim reminder As Date = Today.AddDays(10)
+        PickDate("Licht defekt", "colDatumZusatz", #3/1/2026#, "Tür klemmt")
+        Assert.Equal("Licht defekt", Grid.Rows(1).Cells("colBemerkung").Value)
         SetCell("Tür klemmt", "Art", "Störung")
         SetCell("Tür klemmt", "colFirma", "Lift AG")
         SetCell("Tür klemmt", "colKosten", 120.5D)
         SetCell("Tür klemmt", "colEDatum", reminder)
-        SetCell("Tür klemmt", "colDatumZusatz", #3/1/2026#)
         SetCell("Licht defekt", "colEDatum", reminder)
         SetCell("Licht defekt", "colDATUM", #2/1/2026#)
         SetCell("Licht defekt", "colAbgeschlossen", True)
@@ -70,14 +85,14 @@ Public Class LiftMaengelTests
 
         Assert.Equal({"Störung", "Lift AG", 120.5D}, TestHost.Query("select art, firma, kosten from t_aufzug_maengel where bemerkung='Tür klemmt'").Rows(0).ItemArray)
         Dim termine = TestHost.Query("select m.bemerkung, t.schluessel, t.erinnerungsdt, t.erledigungsdt, t.datum1 from t_fm_termine t join t_aufzug_maengel m on m.id = t.zuid where t.terkategorie = 'Aufzugmaengel' order by 1").Rows
-        Assert.Equal({"Licht defekt", "A12345-001-0001", DBNull.Value, #2/1/2026#, DBNull.Value}, termine(0).ItemArray)
-        Assert.Equal({"Tür klemmt", "A12345-001-0001", reminder, DBNull.Value, #3/1/2026#}, termine(1).ItemArray)
+        Assert.Equal({"Licht defekt", "A12345-001-0001", DBNull.Value, #2/1/2026#, #3/1/2026#}, termine(0).ItemArray)
+        Assert.Equal({"Tür klemmt", "A12345-001-0001", reminder, DBNull.Value, DBNull.Value}, termine(1).ItemArray)
 
         Assert.Empty(Click("cmdExit"))
         Assert.False(m_Form.Visible)
         OpenDefects()
         Assert.Equal(reminder, Grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colBemerkung").Value) = "Tür klemmt").Cells("colEDatum").Value)
-        Assert.Equal("Licht defekt", Grid.Rows(0).Cells("colBemerkung").Value)
+        Assert.Equal("Tür klemmt", Grid.Rows(0).Cells("colBemerkung").Value)
     End Sub
 
     <Fact>
@@ -119,7 +134,7 @@ Public Class LiftMaengelTests
 
     <Fact>
     Public Sub DeleteKey_ClearsDateCell()
-        TestHost.Exec("insert into t_aufzug_maengel (aufzugid, bemerkung) values (@p0, 'Tür klemmt')", m_LiftId)
+        TestHost.Exec("insert into t_aufzug_maengel (aufzugid, bemerkung) values (@p0, 'Tür klemmt'), (@p0, 'Zylinder undicht')", m_LiftId)
         OpenDefects()
         SetCell("Tür klemmt", "colDATUM", #2/1/2026#)
         Grid.CurrentCell = Grid.Rows(0).Cells("colDATUM")
@@ -129,6 +144,15 @@ Public Class LiftMaengelTests
         Grid.Rows(0).Cells("colFirma").Value = "Lift AG"
         TestHost.Invoke(Grid, "OnKeyDown", New KeyEventArgs(Keys.Delete))
         Assert.Equal("Lift AG", Grid.Rows(0).Cells("colFirma").Value)
+
+        ' Delete in the open picker empties the cell, and the grid goes on to the row clicked
+        ClickCell("Tür klemmt", "colDATUM")
+        ClickCell("Tür klemmt", "colDATUM")
+        Dim picker = Grid.EditingControl
+        TestHost.Invoke(picker, "WndProc", Message.Create(picker.Handle, &H100, New IntPtr(Keys.Delete), IntPtr.Zero))
+        ClickCell("Zylinder undicht", "colFirma")
+        Assert.Equal(DBNull.Value, Grid.Rows(0).Cells("colDATUM").Value)
+        Assert.Equal("Zylinder undicht", Grid.CurrentRow.Cells("colBemerkung").Value)
     End Sub
 
     <Fact>

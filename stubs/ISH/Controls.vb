@@ -34,6 +34,27 @@ Namespace ISH
             MyBase.WndProc(m)
         End Sub
 
+        ''' <summary>
+        ''' Before another row becomes current, the edit of the row left is ended, so that a sorted view
+        ''' moves that row to its place before the grid takes the cell to enter, as on .NET; Mono's
+        ''' grid would enter a cell of a row that the new order has just replaced. A cell that has taken
+        ''' its value itself and its editor away (Delete in a date picker) has nothing left to commit;
+        ''' Mono's grid would fail to commit it and keep the cell in edit mode for good.
+        ''' </summary>
+        Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
+            If IsCurrentCellInEditMode AndAlso EditingControl Is Nothing Then CancelEdit()
+            If DataSource IsNot Nothing AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex <> rowIndex AndAlso EndEdit() Then
+                CType(BindingContext(DataSource, DataMember), CurrencyManager).EndCurrentEdit()
+            End If
+            Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+        End Function
+
+        ''' <summary>The mouse ends such an edit before Mono's grid tries to commit it.</summary>
+        Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+            If IsCurrentCellInEditMode AndAlso EditingControl Is Nothing Then CancelEdit()
+            MyBase.OnMouseDown(e)
+        End Sub
+
         Private m_MouseButton As MouseButtons = MouseButtons.Left
 
         ''' <summary>
