@@ -39,8 +39,12 @@ Public Class LiftMaengelTests
         Return Click("cmdAdd", answers)
     End Function
 
+    Private Function RowOf(ByVal remark As String) As DataGridViewRow
+        Return Grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colBemerkung").Value) = remark)
+    End Function
+
     Private Sub SetCell(ByVal remark As String, ByVal column As String, ByVal value As Object)
-        Dim row = Grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colBemerkung").Value) = remark)
+        Dim row = RowOf(remark)
         Grid.CurrentCell = row.Cells(column)
         row.Cells(column).Value = value
         Grid.EndEdit()
@@ -48,9 +52,7 @@ Public Class LiftMaengelTests
     End Sub
 
     Private Sub ClickCell(ByVal remark As String, ByVal column As String)
-        Dim row = Grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colBemerkung").Value) = remark)
-        Dim bounds = Grid.GetCellDisplayRectangle(Grid.Columns(column).Index, row.Index, False)
-        TestHost.MouseClick(Grid, New Point(bounds.X + bounds.Width \ 2, bounds.Y + bounds.Height \ 2), MouseButtons.Left)
+        TestHost.MouseClick(Grid, Grid.GetCellDisplayRectangle(Grid.Columns(column).Index, RowOf(remark).Index, False), MouseButtons.Left)
     End Sub
 
     ''' <summary>Picks a date as the user does: the cell clicked, clicked again for the picker, then another row clicked.</summary>
@@ -91,7 +93,7 @@ Public Class LiftMaengelTests
         Assert.Empty(Click("cmdExit"))
         Assert.False(m_Form.Visible)
         OpenDefects()
-        Assert.Equal(reminder, Grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colBemerkung").Value) = "Tür klemmt").Cells("colEDatum").Value)
+        Assert.Equal(reminder, RowOf("Tür klemmt").Cells("colEDatum").Value)
         Assert.Equal("Tür klemmt", Grid.Rows(0).Cells("colBemerkung").Value)
     End Sub
 

@@ -78,14 +78,12 @@ Public Class LiftMainTests
 
     ''' <summary>Right-clicks a cell as the mouse does; returns the menu that opens.</summary>
     Private Function RightClick(ByVal column As String, ByVal row As Integer) As ContextMenuStrip
-        Dim cell = Grid.GetCellDisplayRectangle(Grid.Columns(column).Index, row, False)
-        TestHost.MouseClick(Grid, New Point(cell.X + cell.Width \ 2, cell.Y + cell.Height \ 2), MouseButtons.Right)
+        TestHost.MouseClick(Grid, Grid.GetCellDisplayRectangle(Grid.Columns(column).Index, row, False), MouseButtons.Right)
         Return {Grid.ContextMenuStrip, Grid.Columns("colSelect").ContextMenuStrip}.Single(Function(m) m.Visible)
     End Function
 
     Private Sub ClickItem(ByVal menu As ContextMenuStrip, ByVal item As String)
-        Dim bounds = menu.Items(item).Bounds
-        TestHost.MouseClick(menu, New Point(bounds.X + bounds.Width \ 2, bounds.Y + bounds.Height \ 2), MouseButtons.Left)
+        TestHost.MouseClick(menu, menu.Items(item).Bounds, MouseButtons.Left)
     End Sub
 
     <Fact>

@@ -39,10 +39,10 @@ Public Class TestHost
         Return target.GetType.GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(target, args)
     End Function
 
-    ''' <summary>A click at a point of a control through its own mouse messages (move, button down, up).</summary>
-    Public Shared Sub MouseClick(ByVal target As Control, ByVal pt As Point, ByVal button As MouseButtons)
+    ''' <summary>A click in the middle of an area of a control through its own mouse messages (move, button down, up).</summary>
+    Public Shared Sub MouseClick(ByVal target As Control, ByVal area As Rectangle, ByVal button As MouseButtons)
         Dim down As Integer = If(button = MouseButtons.Right, &H204, &H201)
-        Dim lParam As New IntPtr(pt.Y << 16 Or pt.X)
+        Dim lParam As New IntPtr((area.Y + area.Height \ 2) << 16 Or (area.X + area.Width \ 2))
         Invoke(target, "WndProc", Message.Create(target.Handle, &H200, IntPtr.Zero, lParam))
         Invoke(target, "WndProc", Message.Create(target.Handle, down, New IntPtr(If(button = MouseButtons.Right, 2, 1)), lParam))
         Invoke(target, "WndProc", Message.Create(target.Handle, down + 1, IntPtr.Zero, lParam))
