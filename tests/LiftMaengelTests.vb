@@ -69,12 +69,16 @@ Public Class LiftMaengelTests
         Assert.Equal({"Bitte füllen Sie die Bemerkung aus!"}, Add(""))
         Assert.Equal({"Speicherung erfolgreich"}, Add("Tür klemmt"))
         Add("Licht defekt")
-        Assert.Equal(2, Grid.Rows.Count)
+        Add("Kabel lose")
+        Assert.Equal(3, Grid.Rows.Count)
         Assert.False(host.Find(Of Button)("cmdSave", m_Form).Enabled)
 
+        ' the middle defect's date moves it to the end, and only it
         Dim reminder As Date = Today.AddDays(10)
         PickDate("Licht defekt", "colDatumZusatz", #3/1/2026#, "Tür klemmt")
-        Assert.Equal("Licht defekt", Grid.Rows(1).Cells("colBemerkung").Value)
+        Assert.Equal("Licht defekt", Grid.Rows(2).Cells("colBemerkung").Value)
+        Assert.All({"Kabel lose", "Tür klemmt"}, Sub(r) Assert.Equal(DBNull.Value, RowOf(r).Cells("colDatumZusatz").Value))
+        Assert.True(host.Find(Of Button)("cmdSave", m_Form).Enabled)
         SetCell("Tür klemmt", "Art", "Störung")
         SetCell("Tür klemmt", "colFirma", "Lift AG")
         SetCell("Tür klemmt", "colKosten", 120.5D)
@@ -87,6 +91,7 @@ Public Class LiftMaengelTests
 
         Assert.Equal({"Störung", "Lift AG", 120.5D}, TestHost.Query("select art, firma, kosten from t_aufzug_maengel where bemerkung='Tür klemmt'").Rows(0).ItemArray)
         Dim termine = TestHost.Query("select m.bemerkung, t.schluessel, t.erinnerungsdt, t.erledigungsdt, t.datum1 from t_fm_termine t join t_aufzug_maengel m on m.id = t.zuid where t.terkategorie = 'Aufzugmaengel' order by 1").Rows
+        Assert.Equal(2, termine.Count)
         Assert.Equal({"Licht defekt", "A12345-001-0001", DBNull.Value, #2/1/2026#, #3/1/2026#}, termine(0).ItemArray)
         Assert.Equal({"Tür klemmt", "A12345-001-0001", reminder, DBNull.Value, DBNull.Value}, termine(1).ItemArray)
 
@@ -94,7 +99,7 @@ Public Class LiftMaengelTests
         Assert.False(m_Form.Visible)
         OpenDefects()
         Assert.Equal(reminder, RowOf("Tür klemmt").Cells("colEDatum").Value)
-        Assert.Equal("Tür klemmt", Grid.Rows(0).Cells("colBemerkung").Value)
+        Assert.Equal({"Kabel lose", "Tür klemmt", "Licht defekt"}, Grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("colBemerkung").Value))
     End Sub
 
     <Fact>
@@ -125,13 +130,21 @@ Public Class LiftMaengelTests
         Assert.True(m_Form.Visible)
         Assert.Equal("Lift AG", TestHost.Query("select firma from t_aufzug_maengel").Rows(0)(0))
 
+        ' a date picked, then "Schließen" at once: leaving the grid ends the row's edit, and the close asks
+        ClickCell("Tür klemmt", "colDATUM")
+        ClickCell("Tür klemmt", "colDATUM")
+        CType(Grid.EditingControl, DateTimePicker).Value = #2/1/2026#
+        Dim cmdExit = host.Find(Of Button)("cmdExit", m_Form)
+        Assert.Single(TestHost.MsgBoxes(Sub() TestHost.MouseClick(cmdExit, cmdExit.ClientRectangle, MouseButtons.Left), "Cancel"))
+        Assert.True(m_Form.Visible)
+
         SetCell("Tür klemmt", "colFirma", "Aufzug GmbH")
         Add("Licht defekt", "No")
         Assert.Equal(2, Grid.Rows.Count)
         SetCell("Tür klemmt", "colFirma", "Aufzug GmbH")
         Click("cmdExit", "No")
         Assert.False(m_Form.Visible)
-        Assert.Equal("Lift AG", TestHost.Query("select firma from t_aufzug_maengel where bemerkung='Tür klemmt'").Rows(0)(0))
+        Assert.Equal({"Lift AG", DBNull.Value}, TestHost.Query("select firma, datumbehebung from t_aufzug_maengel where bemerkung='Tür klemmt'").Rows(0).ItemArray)
     End Sub
 
     <Fact>

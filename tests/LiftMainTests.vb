@@ -97,7 +97,12 @@ Public Class LiftMainTests
         Assert.All(Grid.Rows.Cast(Of DataGridViewRow), Sub(r) Assert.True(CBool(r.Cells("colSelect").Value)))
         ClickItem(RightClick("colSelect", 0), "mnuDeselectAll")
         Assert.All(Grid.Rows.Cast(Of DataGridViewRow), Sub(r) Assert.False(CBool(r.Cells("colSelect").Value)))
+
+        ' a box checked just before the menu takes the menu's value, also when the grid is clicked again
+        TestHost.MouseClick(Grid, Grid.GetCellDisplayRectangle(Grid.Columns("colSelect").Index, 0, False), MouseButtons.Left)
+        ClickItem(RightClick("colSelect", 0), "mnuDeselectAll")
         Assert.Same(Grid.ContextMenuStrip, RightClick("colLiftID", 0))
+        Assert.All(Grid.Rows.Cast(Of DataGridViewRow), Sub(r) Assert.False(CBool(r.Cells("colSelect").Value)))
     End Sub
 
     Private Function ClickCell(ByVal column As String, ByVal row As Integer, ParamArray answers As String()) As List(Of String)
@@ -156,9 +161,11 @@ Public Class LiftMainTests
         Assert.Equal({"Keine Einträge wurden gewählt!"}, TestHost.MsgBoxes(Sub() cmdReports.PerformClick()))
         Assert.Empty(ReportWindows)
 
-        Grid.Rows(0).Cells("colSelect").Value = True
-        Grid.Rows(1).Cells("colSelect").Value = True
-        cmdReports.PerformClick()
+        ' each click on a check box toggles it; the button's click takes the last one in
+        For Each row In {0, 1, 1, 1}
+            TestHost.MouseClick(Grid, Grid.GetCellDisplayRectangle(Grid.Columns("colSelect").Index, row, False), MouseButtons.Left)
+        Next
+        TestHost.MouseClick(cmdReports, cmdReports.ClientRectangle, MouseButtons.Left)
         cmdReports.PerformClick()
         Dim windows = ReportWindows()
         Assert.Equal(2, windows.Count)

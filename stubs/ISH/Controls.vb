@@ -35,14 +35,25 @@ Namespace ISH
         End Sub
 
         ''' <summary>
+        ''' A cell's edit begins an edit of its bound row, as on .NET: the row takes the cell's value,
+        ''' and a sorted view moves the row only when its edit ends. Mono's grid would end the row's
+        ''' edit with the value, and the view would move the row while the grid still commits it.
+        ''' </summary>
+        Protected Overrides Sub OnCellBeginEdit(ByVal e As DataGridViewCellCancelEventArgs)
+            MyBase.OnCellBeginEdit(e)
+            If Not e.Cancel Then TryCast(Rows(e.RowIndex).DataBoundItem, System.ComponentModel.IEditableObject)?.BeginEdit()
+        End Sub
+
+        ''' <summary>
         ''' Before another row becomes current, the edit of the row left is ended, so that a sorted view
         ''' moves that row to its place before the grid takes the cell to enter, as on .NET; Mono's
         ''' grid would enter a cell of a row that the new order has just replaced. A cell that has taken
         ''' its value itself and its editor away (Delete in a date picker) has nothing left to commit;
-        ''' Mono's grid would fail to commit it and keep the cell in edit mode for good.
+        ''' Mono's grid would fail to commit it and keep the cell in edit mode for good. A check box
+        ''' is edited without an editor too: its edit stays.
         ''' </summary>
         Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
-            If IsCurrentCellInEditMode AndAlso EditingControl Is Nothing Then CancelEdit()
+            If EditorLost Then CancelEdit()
             If DataSource IsNot Nothing AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex <> rowIndex AndAlso EndEdit() Then
                 CType(BindingContext(DataSource, DataMember), CurrencyManager).EndCurrentEdit()
             End If
@@ -51,9 +62,38 @@ Namespace ISH
 
         ''' <summary>The mouse ends such an edit before Mono's grid tries to commit it.</summary>
         Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
-            If IsCurrentCellInEditMode AndAlso EditingControl Is Nothing Then CancelEdit()
+            If EditorLost Then CancelEdit()
             MyBase.OnMouseDown(e)
         End Sub
+
+        ''' <summary>
+        ''' Leaving the grid ends the edit of its current row too, as the grid's validation does on
+        ''' .NET; Mono's grid would end only the cell's.
+        ''' </summary>
+        Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+            MyBase.OnLeave(e)
+            If DataSource IsNot Nothing Then CType(BindingContext(DataSource, DataMember), CurrencyManager).EndCurrentEdit()
+        End Sub
+
+        ''' <summary>
+        ''' A value set on the current cell while it edits itself (a check box) becomes the value of
+        ''' its edit, as on .NET; Mono's grid would commit the value that the edit held before.
+        ''' </summary>
+        Protected Overrides Sub OnCellValueChanged(ByVal e As DataGridViewCellEventArgs)
+            Dim cell As IDataGridViewEditingCell = TryCast(CurrentCell, IDataGridViewEditingCell)
+            If cell IsNot Nothing AndAlso IsCurrentCellInEditMode AndAlso CurrentCellAddress = New Point(e.ColumnIndex, e.RowIndex) Then
+                cell.EditingCellValueChanged = False
+                cell.PrepareEditingCellForEdit(False)
+            End If
+            MyBase.OnCellValueChanged(e)
+        End Sub
+
+        ''' <summary>The current cell is in edit mode without its editor, and does not edit itself.</summary>
+        Private ReadOnly Property EditorLost As Boolean
+            Get
+                Return IsCurrentCellInEditMode AndAlso EditingControl Is Nothing AndAlso Not TypeOf CurrentCell Is IDataGridViewEditingCell
+            End Get
+        End Property
 
         Private m_MouseButton As MouseButtons = MouseButtons.Left
 
