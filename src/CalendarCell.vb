@@ -76,7 +76,7 @@ Public Class CalendarCell
             ' An empty cell opens the picker on today's date, because its Value setter maps
             ' Nothing to Now. If CDate cannot convert the value, the empty Catch leaves the
             ' picker showing its previous date.
-            If Me.Value.ToString <> String.Empty Then
+            If Not IsNothing(Me.Value) AndAlso Me.Value.ToString <> String.Empty Then
                 ctl.Value = CDate(Me.Value.ToString)
             Else
                 ctl.Value = Nothing
@@ -126,10 +126,10 @@ Public Class CalendarCell
     Private Sub CalendarEditingControl_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
         Try
             If e.KeyCode = Keys.Back Or e.KeyCode = Keys.Delete Then
-                ' The picker cannot show an empty value, so DBNull goes into the cell itself
-                ' and the picker is then detached.
+                ' The picker cannot show an empty value, so its edit is ended first and DBNull
+                ' then goes into the cell itself, where no open editor can write a date back.
+                DataGridView.EndEdit()
                 Value = DBNull.Value
-                DetachEditingControl()
             End If
 
         Catch ex As Exception

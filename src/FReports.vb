@@ -2,7 +2,7 @@ Imports ISH.XMLStructure
 
 Public Class FReports
     Private m_DataSource As ISHDataSource
-    Private m_AutoIds As String
+    Private m_AutoIds As String = String.Empty
     Private Const SepPNR = ";"
 
     ''' <summary>
@@ -142,8 +142,8 @@ Public Class FReports
     Public Shared Function PNRs2Names(PNRs As String, ds As ISHDataSource) As String
         If ds IsNot Nothing AndAlso PNRs <> String.Empty Then
 
+            Dim olds As ConnectionState = ds.Connection.State
             Try
-                Dim olds As ConnectionState = ds.Connection.State
                 If olds <> ConnectionState.Open Then
                     ds.OpenConnection()
                 End If
@@ -185,6 +185,7 @@ Public Class FReports
                 End If
 
             Catch ex As Exception
+                If (olds = ConnectionState.Closed) Then ds.CloseConnection()
                 Return String.Empty
             End Try
 

@@ -131,10 +131,12 @@ Public Class LiftMaengel
                 If Me.cmdSave.Enabled Then
                     Dim result As MsgBoxResult
                     result = MsgBox("Achtung Sie haben einige Werte verändert und wenn Sie jetzt hinzufügen gehen diese Werte verloren!" & vbNewLine & "Wollen Sie diese Werte speichern?", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question, "Schließen...")
-                    ' Yes saves first, No continues and the reload below drops the pending edits,
-                    ' and Cancel aborts the insert.
+                    ' Yes saves first and adds only when Save is disabled again (the save went
+                    ' through), No continues and the reload below drops the pending edits, and
+                    ' Cancel aborts the insert.
                     If result = MsgBoxResult.Yes Then
                         cmdSave_Click(Nothing, Nothing)
+                        If Me.cmdSave.Enabled Then Exit Sub
                     ElseIf result = MsgBoxResult.Cancel Then
                         Exit Sub
                     End If
@@ -173,11 +175,11 @@ Public Class LiftMaengel
         Try
             Dim sMsg As String = ""
 
-            ' Every row is checked, including unchanged and completed ones, and nothing is written
-            ' while any row fails.
+            ' Only a reminder date that was changed is checked, so an older defect whose reminder has
+            ' passed does not block the save, and nothing is written while any row fails.
             For Each row As DataRow In m_Datatable.Rows
                 Dim DatumErinnerung As Date? = IIf(IsDBNull(row!DatumErinnerung), Nothing, row!DatumErinnerung)
-                If DatumErinnerung.HasValue Then
+                If DatumErinnerung.HasValue AndAlso Not row!DatumErinnerung.Equals(row("DatumErinnerung", DataRowVersion.Original)) Then
                     ' The reminder must be at least one day ahead. At 10:00 on the 5th, a reminder
                     ' at 09:00 on the 6th is rejected, and 10:01 on the 6th passes.
                     If DatumErinnerung < Now.AddDays(1) Then
@@ -286,7 +288,7 @@ Public Class LiftMaengel
 
     Private Sub dgMaengel_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles dgMaengel.DataError
         If e.ColumnIndex >= 0 Then
-            If Me.dgMaengel.Columns(e.ColumnIndex + 1).Name = colDATUM.Name Then
+            If Me.dgMaengel.Columns(e.ColumnIndex).Name = colKosten.Name Then
 
                 MsgBox("Bitte eine Zahl eingeben!", MsgBoxStyle.Exclamation, "")
             End If

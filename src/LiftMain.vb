@@ -212,7 +212,7 @@ Public Class LiftMain
                             objcmd = Nothing
                             m_datasource.CloseConnection()
                         Catch ex As Exception
-                            If Not objtrans Is Nothing Then objtrans.Rollback()
+                            If Not objtrans Is Nothing AndAlso Not objtrans.Connection Is Nothing Then objtrans.Rollback()
                             If Not m_datasource Is Nothing Then m_datasource.CloseConnection()
                             MsgBox("Fehler beim Löschen des Datensatzes!", MsgBoxStyle.Critical, "Fehler...")
                         End Try
@@ -358,8 +358,8 @@ Public Class LiftMain
     End Sub
 
     ''' <summary>
-    ''' Returns the number of rows shown. On any exception the Catch falls through and the function
-    ''' returns the default 0, so the status label then reads 0 entries.
+    ''' Returns the number of rows shown. On any exception the connection is closed, a message is
+    ''' shown and the function returns the default 0, so the status label then reads 0 entries.
     ''' </summary>
     Private Function FillLiftListFilter() As Integer
         Try
@@ -435,7 +435,8 @@ Public Class LiftMain
             m_datasource.CloseConnection()
             Return recordCount
         Catch ex As Exception
-
+            If Not m_datasource Is Nothing Then m_datasource.CloseConnection()
+            MsgBox("Fehler beim Filtern der Aufzugsübersichtsliste!", MsgBoxStyle.Critical)
         End Try
 
     End Function

@@ -104,13 +104,19 @@ Public Class LiftMaengelTests
 
     <Fact>
     Public Sub Save_RefusesReminderBeforeTomorrow()
+        ' an older defect whose reminder has passed, unchanged, does not count
+        TestHost.Exec("insert into t_aufzug_maengel (aufzugid, bemerkung) values (@p0, 'Seil')", m_LiftId)
+        TestHost.Exec("insert into t_fm_termine (bereich, terkategorie, zuid, erinnerungsdt) select 'Aufzugsmanagement', 'Aufzugmaengel', id, @p0 from t_aufzug_maengel", Today.AddDays(-3))
         OpenDefects()
         Add("Tür klemmt")
         SetCell("Tür klemmt", "colEDatum", Today)
         Dim texts = Click("cmdSave")
         Assert.Equal({"Bitte korrigieren Sie folgende üngültige Eingaben." & vbNewLine & "Tür klemmt" & vbNewLine & "Erinnerungsdatum kann nicht vor heute gewählt werden."}, texts)
-        Assert.Equal(0L, TestHost.Query("select count(*) from t_fm_termine").Rows(0)(0))
-        Assert.Equal(DBNull.Value, TestHost.Query("select datumerinnerung from t_aufzug_maengel").Rows(0)(0))
+        Assert.Equal(1L, TestHost.Query("select count(*) from t_fm_termine").Rows(0)(0))
+        Assert.Equal(DBNull.Value, TestHost.Query("select datumerinnerung from t_aufzug_maengel where bemerkung='Tür klemmt'").Rows(0)(0))
+
+        SetCell("Tür klemmt", "colEDatum", Today.AddDays(2))
+        Assert.Equal({"Liste der Mängel wurde aktuallisiert"}, Click("cmdSave"))
     End Sub
 
     <Fact>
@@ -122,6 +128,13 @@ Public Class LiftMaengelTests
         Dim question = "Achtung Sie haben einige Werte verändert und wenn Sie jetzt hinzufügen gehen diese Werte verloren!" & vbNewLine & "Wollen Sie diese Werte speichern?"
         Assert.Equal({question}, Add("Licht defekt", "Cancel"))
         Assert.Equal(1, Grid.Rows.Count)
+
+        ' Yes, and the save is refused: nothing is added, and the edits stay
+        SetCell("Tür klemmt", "colEDatum", Today)
+        Assert.Equal(question, Add("Licht defekt", "Yes").First)
+        Assert.Equal(1, Grid.Rows.Count)
+        Assert.Equal("Lift AG", RowOf("Tür klemmt").Cells("colFirma").Value)
+        SetCell("Tür klemmt", "colEDatum", DBNull.Value)
         Assert.Single(Click("cmdExit", "Cancel"))
         Assert.True(m_Form.Visible)
         Assert.Equal(DBNull.Value, TestHost.Query("select firma from t_aufzug_maengel").Rows(0)(0))

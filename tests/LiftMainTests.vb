@@ -126,6 +126,12 @@ Public Class LiftMainTests
         For Each table In {"t_aufzug where auto_id=" & ids(0), "t_aufzug_wartung", "t_aufzug_maengel", "t_fm_termine"}
             Assert.Equal(0L, TestHost.Query("select count(*) from " & table).Rows(0)(0))
         Next
+
+        ' a later delete that fails after the lift's is reported, and the connection is closed
+        TestHost.Exec("insert into t_aufzug_maengel (aufzugid, bemerkung) values (@p0, 'Seil')", ids(1))
+        TestHost.Exec("create function nodel() returns trigger as 'begin raise exception ''gesperrt''; end' language plpgsql; create trigger nodel before delete on t_aufzug_maengel for each row execute function nodel()")
+        Assert.Equal("Fehler beim Löschen des Datensatzes!", ClickCell("loeschen", 0, "Yes").Last)
+        Assert.Equal(ConnectionState.Closed, ISH.XMLStructure.XMLProject.ActiveProject.GetDataSource(TestHost.DataSourceName).Connection.State)
     End Sub
 
     <Fact>

@@ -47,24 +47,14 @@ Namespace ISH
         ''' <summary>
         ''' Before another row becomes current, the edit of the row left is ended, so that a sorted view
         ''' moves that row to its place before the grid takes the cell to enter, as on .NET; Mono's
-        ''' grid would enter a cell of a row that the new order has just replaced. A cell that has taken
-        ''' its value itself and its editor away (Delete in a date picker) has nothing left to commit;
-        ''' Mono's grid would fail to commit it and keep the cell in edit mode for good. A check box
-        ''' is edited without an editor too: its edit stays.
+        ''' grid would enter a cell of a row that the new order has just replaced.
         ''' </summary>
         Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
-            If EditorLost Then CancelEdit()
             If DataSource IsNot Nothing AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex <> rowIndex AndAlso EndEdit() Then
                 CType(BindingContext(DataSource, DataMember), CurrencyManager).EndCurrentEdit()
             End If
             Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
         End Function
-
-        ''' <summary>The mouse ends such an edit before Mono's grid tries to commit it.</summary>
-        Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
-            If EditorLost Then CancelEdit()
-            MyBase.OnMouseDown(e)
-        End Sub
 
         ''' <summary>
         ''' Leaving the grid ends the edit of its current row too, as the grid's validation does on
@@ -87,13 +77,6 @@ Namespace ISH
             End If
             MyBase.OnCellValueChanged(e)
         End Sub
-
-        ''' <summary>The current cell is in edit mode without its editor, and does not edit itself.</summary>
-        Private ReadOnly Property EditorLost As Boolean
-            Get
-                Return IsCurrentCellInEditMode AndAlso EditingControl Is Nothing AndAlso Not TypeOf CurrentCell Is IDataGridViewEditingCell
-            End Get
-        End Property
 
         Private m_MouseButton As MouseButtons = MouseButtons.Left
 
