@@ -49,7 +49,7 @@ Partial Class LiftMain
         Me.colFill = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.colAutoID = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.cmnuLift = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.add_brandschutz = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuAdd = New System.Windows.Forms.ToolStripMenuItem()
         Me.lblFilterCount = New System.Windows.Forms.Label()
         Me.cmdImport = New System.Windows.Forms.Button()
         Me.cmdReports = New System.Windows.Forms.Button()
@@ -317,15 +317,15 @@ Partial Class LiftMain
         '
         'cmnuLift
         '
-        Me.cmnuLift.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.add_brandschutz})
+        Me.cmnuLift.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuAdd})
         Me.cmnuLift.Name = "ContextMenuStrip1"
         Me.cmnuLift.Size = New System.Drawing.Size(137, 26)
         '
-        'add_brandschutz
+        'mnuAdd
         '
-        Me.add_brandschutz.Name = "add_brandschutz"
-        Me.add_brandschutz.Size = New System.Drawing.Size(136, 22)
-        Me.add_brandschutz.Text = "Hinzufügen"
+        Me.mnuAdd.Name = "mnuAdd"
+        Me.mnuAdd.Size = New System.Drawing.Size(136, 22)
+        Me.mnuAdd.Text = "Hinzufügen"
         '
         'lblFilterCount
         '
@@ -662,7 +662,7 @@ Partial Class LiftMain
     Friend WithEvents cmdReports1 As System.Windows.Forms.Button
     Friend WithEvents dgLift As ISH.ISH_DataGridView
     Friend WithEvents cmnuLift As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents add_brandschutz As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAdd As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents colDelete As System.Windows.Forms.DataGridViewImageColumn
     Friend WithEvents panLift As System.Windows.Forms.Panel
     Friend WithEvents chkFilLiegID As System.Windows.Forms.CheckBox

@@ -15,7 +15,7 @@ Public Class LiftMain
     Private m_LiftBearbeitung As LiftEdit
     Private m_ReportWindows_alt As FReports = Nothing
     Private m_SecPolicy As LROOESecurityPolicy
-    Private m_LastSelected_BRSId As Integer = -1
+    Private m_LastSelected_AutoId As Integer = -1
     Private m_FirstVisibleRowIndex As Integer = -1
     Private m_pluginmanager As PlugInManager
     Public Const ProvidedName As String = "Aufzugsmanagement"
@@ -108,19 +108,19 @@ Public Class LiftMain
             dgLift.SuspendLayout()
 
 
-            Dim DtBrs As DataTable
+            Dim DtLift As DataTable
             ' At group level 100 or below the full list is shown without per-row permission
             ' checks.
             If m_SecPolicy.GroupLevel <= 100 Then
-                DtBrs = m_datasource.RunQuery(My.Resources.sqlLiftList)
+                DtLift = m_datasource.RunQuery(My.Resources.sqlLiftList)
             Else
-                DtBrs = m_datasource.RunQuery(My.Resources.sqlLiftList)
+                DtLift = m_datasource.RunQuery(My.Resources.sqlLiftList)
                 Dim HiddenLiftIDs = New ArrayList
                 ' Rows the user may not read are collected first and removed after the loop,
                 ' because removing rows from a DataTable while enumerating Rows would break the
                 ' enumeration. A failed policy lookup is swallowed and leaves that row visible.
                 ' Rows whose LIEG_ID is null are never removed.
-                For Each row As DataRow In DtBrs.Rows
+                For Each row As DataRow In DtLift.Rows
                     Try
                         If Not LROOESecurityProvider.GetInheritedSecPolicyProjectDependend(ProvidedName, row.Item("LIEG_ID").ToString()).AllowRead Then
                             If Not IsDBNull(row.Item("LIEG_ID")) Then HiddenLiftIDs.Add(row)
@@ -130,7 +130,7 @@ Public Class LiftMain
                 Next
 
                 For Each HiddenLiftID As DataRow In HiddenLiftIDs
-                    DtBrs.Rows.Remove(HiddenLiftID)
+                    DtLift.Rows.Remove(HiddenLiftID)
                 Next
             End If
             Dim OldDisplayedScrollingRowindex As Integer = dgLift.FirstDisplayedScrollingRowIndex
@@ -139,7 +139,7 @@ Public Class LiftMain
                 OldSelectedRowIndex = dgLift.SelectedRows(0).Index
             End If
 
-            dgLift.DataSource = DtBrs
+            dgLift.DataSource = DtLift
 
             ' Only positive indices are restored. Row 0 and the -100 "no selection" marker are
             ' skipped, and the Rows.Count check keeps the index inside a list that may now be
@@ -167,7 +167,7 @@ Public Class LiftMain
 
                     ' Stores the clicked row's Auto_ID and scroll position before the list panel
                     ' is replaced by the editor.
-                    m_LastSelected_BRSId = CInt(tRow.Cells(colAutoID.Name).Value)
+                    m_LastSelected_AutoId = CInt(tRow.Cells(colAutoID.Name).Value)
                     m_FirstVisibleRowIndex = dgLift.FirstDisplayedScrollingRowIndex
 
                     Dim tLiegId As String
@@ -226,7 +226,7 @@ Public Class LiftMain
     End Sub
     Private Sub cmnuLift_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles cmnuLift.ItemClicked
         ' A new record is opened with autoID "0" and liegid "0".
-        SelectActivePanel("Aufzug", CStr(0), "neu", CStr(0))
+        SelectActivePanel("Aufzug", "0", "neu", "0")
         cmnuLift.Hide()
     End Sub
     ''' <summary>
@@ -382,11 +382,11 @@ Public Class LiftMain
             SelectCommand.CommandText = SelectCommand.CommandText.Replace("@eig", "'" + cmbEig.Text.Replace("*", "%").Replace("'", "''") + "'")
             SelectCommand.CommandText = SelectCommand.CommandText.Replace("@objbez", "'" + cmbObjBez.Text.Replace("*", "%").Replace("'", "''") + "'")
 
-            Dim DtAdr As DataTable
-            Dim AdrAdapter As DbDataAdapter = m_datasource.GetDataAdapter(SelectCommand)
-            Dim DsAdr As New DataSet
-            AdrAdapter.Fill(DsAdr)
-            DtAdr = DsAdr.Tables(0)
+            Dim DtLift As DataTable
+            Dim LiftAdapter As DbDataAdapter = m_datasource.GetDataAdapter(SelectCommand)
+            Dim DsLift As New DataSet
+            LiftAdapter.Fill(DsLift)
+            DtLift = DsLift.Tables(0)
 
             ' At group level 100 or below the filtered result is bound without per-row permission
             ' checks.
@@ -397,7 +397,7 @@ Public Class LiftMain
                     OldSelectedRowIndex = dgLift.SelectedRows(0).Index
                 End If
 
-                dgLift.DataSource = DtAdr
+                dgLift.DataSource = DtLift
 
                 If dgLift.Rows.Count > OldDisplayedScrollingRowindex AndAlso OldDisplayedScrollingRowindex > 0 Then dgLift.FirstDisplayedScrollingRowIndex = OldDisplayedScrollingRowindex
                 If dgLift.Rows.Count > OldSelectedRowIndex AndAlso OldSelectedRowIndex > 0 Then dgLift.Rows(OldSelectedRowIndex).Selected = True
@@ -405,7 +405,7 @@ Public Class LiftMain
                 ' Same two-pass removal as in FillLiftList. Here rows with a null LIEG_ID are not
                 ' exempted.
                 Dim HiddenLiftIDs = New ArrayList
-                For Each row As DataRow In DtAdr.Rows
+                For Each row As DataRow In DtLift.Rows
                     Try
                         If Not LROOESecurityProvider.GetInheritedSecPolicyProjectDependend(ProvidedName, row.Item("LIEG_ID").ToString()).AllowRead Then
                             HiddenLiftIDs.Add(row)
@@ -414,9 +414,9 @@ Public Class LiftMain
                     End Try
                 Next
                 For Each HiddenLiftID As DataRow In HiddenLiftIDs
-                    DtAdr.Rows.Remove(HiddenLiftID)
+                    DtLift.Rows.Remove(HiddenLiftID)
                 Next
-                DtAdr.AcceptChanges()
+                DtLift.AcceptChanges()
 
                 Dim OldDisplayedScrollingRowindex As Integer = dgLift.FirstDisplayedScrollingRowIndex
                 Dim OldSelectedRowIndex As Integer = -100
@@ -424,12 +424,12 @@ Public Class LiftMain
                     OldSelectedRowIndex = dgLift.SelectedRows(0).Index
                 End If
 
-                dgLift.DataSource = DtAdr
+                dgLift.DataSource = DtLift
 
                 If dgLift.Rows.Count > OldDisplayedScrollingRowindex AndAlso OldDisplayedScrollingRowindex > 0 Then dgLift.FirstDisplayedScrollingRowIndex = OldDisplayedScrollingRowindex
                 If dgLift.Rows.Count > OldSelectedRowIndex AndAlso OldSelectedRowIndex > 0 Then dgLift.Rows(OldSelectedRowIndex).Selected = True
             End If
-            recordCount = DtAdr.Rows.Count
+            recordCount = DtLift.Rows.Count
 
             SelectCommand.Dispose()
             m_datasource.CloseConnection()
@@ -522,7 +522,7 @@ Public Class LiftMain
 
     End Sub
 
-    Private Sub chkWIEin_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkFilWIEin.CheckedChanged
+    Private Sub chkFilWIEin_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkFilWIEin.CheckedChanged
         ColorChange(sender)
     End Sub
     Private Sub chkFilAdr_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkFilAdr.CheckStateChanged
@@ -532,7 +532,7 @@ Public Class LiftMain
         ColorChange(sender)
     End Sub
 
-    Private Sub chkFilGrstNr_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkFilObjBez.CheckStateChanged
+    Private Sub chkFilObjBez_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkFilObjBez.CheckStateChanged
         ColorChange(sender)
     End Sub
 
@@ -543,10 +543,10 @@ Public Class LiftMain
         ColorChange(sender)
     End Sub
 
-    Private Sub ColorChange(ByVal tChekcBox As CheckBox)
+    Private Sub ColorChange(ByVal tCheckBox As CheckBox)
         ' Checked (exclude) shows light red and unchecked shows light green, matching the initial
         ' designer colour of the filter buttons.
-        tChekcBox.BackColor = CType(IIf(tChekcBox.Checked, Color.FromArgb(255, 192, 192), Color.FromArgb(192, 255, 192)), Color)
+        tCheckBox.BackColor = CType(IIf(tCheckBox.Checked, Color.FromArgb(255, 192, 192), Color.FromArgb(192, 255, 192)), Color)
     End Sub
 
     Private Sub cmdReports_Click_alt(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdReports1.Click
@@ -699,22 +699,22 @@ Public Class LiftMain
         Dim tWidth As Integer = CInt(tScreen.WorkingArea.Width / m_ReportWindows.Count)
 
         Dim i As Integer = 0
-        For Each tFoms As Form In m_ReportWindows.Values
-            tFoms.WindowState = FormWindowState.Normal
-            tFoms.Location = New Point(tWidth * i, 0)
-            tFoms.Size = New Size(tWidth, tScreen.WorkingArea.Height)
+        For Each tWindow As Form In m_ReportWindows.Values
+            tWindow.WindowState = FormWindowState.Normal
+            tWindow.Location = New Point(tWidth * i, 0)
+            tWindow.Size = New Size(tWidth, tScreen.WorkingArea.Height)
             i += 1
         Next
     End Sub
 
     Private Sub MinimizeWindows(ByVal sender As Object, ByVal e As EventArgs)
-        For Each tFoms As Form In m_ReportWindows.Values
-            tFoms.WindowState = FormWindowState.Minimized
+        For Each tWindow As Form In m_ReportWindows.Values
+            tWindow.WindowState = FormWindowState.Minimized
         Next
     End Sub
     Private Sub RestoreWindows(ByVal sender As Object, ByVal e As EventArgs)
-        For Each tFoms As Form In m_ReportWindows.Values
-            tFoms.WindowState = FormWindowState.Normal
+        For Each tWindow As Form In m_ReportWindows.Values
+            tWindow.WindowState = FormWindowState.Normal
         Next
     End Sub
     ''' <summary>

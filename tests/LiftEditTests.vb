@@ -73,7 +73,7 @@ Public Class LiftEditTests
     Public Sub New_RefusedWithoutLiegIdThenInsertedAndListed()
         host.Open()
         Dim menu As ContextMenuStrip = Grid.ContextMenuStrip
-        TestHost.Invoke(menu, "OnItemClicked", New ToolStripItemClickedEventArgs(menu.Items("add_brandschutz")))
+        TestHost.Invoke(menu, "OnItemClicked", New ToolStripItemClickedEventArgs(menu.Items("mnuAdd")))
         Assert.Equal("", Field(Of TextBox)("txtLiegID").Text)
 
         Assert.Equal({"Bitte geben Sie eine Lieg-ID ein!"}, Click("cmdFinalize"))
@@ -176,7 +176,7 @@ Public Class LiftEditTests
 
         Field(Of Button)("cmdCancel").PerformClick()
         Dim menu As ContextMenuStrip = Grid.ContextMenuStrip
-        TestHost.Invoke(menu, "OnItemClicked", New ToolStripItemClickedEventArgs(menu.Items("add_brandschutz")))
+        TestHost.Invoke(menu, "OnItemClicked", New ToolStripItemClickedEventArgs(menu.Items("mnuAdd")))
         Assert.Equal({"Bitte speichern Sie den Aufzug zuerst!"}, Click("cmdMaengel"))
     End Sub
 End Class
