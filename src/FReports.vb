@@ -107,15 +107,15 @@ Public Class FReports
 
                     ' With no matching properties, no data source is added.
                     If dtLiegenschaften IsNot Nothing AndAlso dtLiegenschaften.Rows.Count > 0 Then
-                        Dim LieghezeList As String = ""
+                        Dim LiegIdList As String = ""
                         For Each r As DataRow In dtLiegenschaften.Rows
                             ' Single quotes are doubled so each id stays inside its SQL string
                             ' literal.
-                            LieghezeList &= "'" & r("LIEG_ID").ToString.Replace("'", "''") & "',"
+                            LiegIdList &= "'" & r("LIEG_ID").ToString.Replace("'", "''") & "',"
                         Next
-                        LieghezeList = LieghezeList.TrimEnd(",")
+                        LiegIdList = LiegIdList.TrimEnd(",")
 
-                        dt = m_DataSource.RunQuery(My.Resources.sqlAufzugGesamtaufstellung.Replace("@rkvids", "SELECT RKV_ID FROM T_ITEMS_POINT WHERE Left(Rkv_Id,6) in (" & LieghezeList & ")"))
+                        dt = m_DataSource.RunQuery(My.Resources.sqlAufzugGesamtaufstellung.Replace("@rkvids", "SELECT RKV_ID FROM T_ITEMS_POINT WHERE Left(Rkv_Id,6) in (" & LiegIdList & ")"))
                         rept = New Microsoft.Reporting.WinForms.ReportDataSource("IDLROOE_AufzugGesamt", dt)
 
                         DataSourceList.Add(rept) ' IDLROOE_AufzugGesamt
@@ -142,9 +142,9 @@ Public Class FReports
     Public Shared Function PNRs2Names(PNRs As String, ds As ISHDataSource) As String
         If ds IsNot Nothing AndAlso PNRs <> String.Empty Then
 
-            Dim olds As ConnectionState = ds.Connection.State
+            Dim oldState As ConnectionState = ds.Connection.State
             Try
-                If olds <> ConnectionState.Open Then
+                If oldState <> ConnectionState.Open Then
                     ds.OpenConnection()
                 End If
 
@@ -173,7 +173,7 @@ Public Class FReports
 
                 ' The connection is closed only if it was closed on entry. A caller holding it
                 ' open, like BuildReportDatasource, keeps it open.
-                If (olds = ConnectionState.Closed) Then
+                If (oldState = ConnectionState.Closed) Then
                     ds.CloseConnection()
                 End If
 
@@ -185,7 +185,7 @@ Public Class FReports
                 End If
 
             Catch ex As Exception
-                If (olds = ConnectionState.Closed) Then ds.CloseConnection()
+                If (oldState = ConnectionState.Closed) Then ds.CloseConnection()
                 Return String.Empty
             End Try
 

@@ -82,11 +82,10 @@ Public Class LiftMaengel
             ' writes, or saved dates will not show after a reload.
             sql = sql & " left join t_fm_termine on mangel.id = t_fm_termine.zuid and t_fm_termine.bereich = 'Aufzugsmanagement' and terkategorie='Aufzugmaengel' " &
                 " where aufzugid =" & m_autoId & " order by bemerkung "
-            Dim dedi As DataTable = m_DataSource.RunQuery(sql)
-            m_Datatable = dedi
+            m_Datatable = m_DataSource.RunQuery(sql)
             ' The view's sort on DatumZusatz sets the display order and overrides the SQL order by
             ' bemerkung.
-            Me.dgMaengel.DataSource = New DataView(dedi, "", "DatumZusatz", DataViewRowState.CurrentRows)
+            Me.dgMaengel.DataSource = New DataView(m_Datatable, "", "DatumZusatz", DataViewRowState.CurrentRows)
 
             ' The handler is attached after binding, so filling the table does not count as a
             ' change. Any later row change enables Save, and the enabled Save button is the
@@ -257,7 +256,7 @@ Public Class LiftMaengel
     ''' Errors are shown here and not rethrown, so a failing appointment does not stop the caller's
     ''' save loop.
     ''' </summary>
-    Public Shared Sub InsertIntoTFMTermine(ByVal m_datasource As ISHDataSource, ByVal ID As Integer, ByVal ErinDate As Date?, ByVal ErledDate As Date?, ByVal DatumZusatz As Date?, ByVal Tername As String, ByVal TerBeschreibung As String _
+    Public Shared Sub InsertIntoTFMTermine(ByVal DataSource As ISHDataSource, ByVal ID As Integer, ByVal ErinDate As Date?, ByVal ErledDate As Date?, ByVal DatumZusatz As Date?, ByVal Tername As String, ByVal TerBeschreibung As String _
                           , ByVal TerKategorie As String, ByVal Bereich As String, ByVal LiegID As String, ByVal Abgeschlossen As Boolean, Optional ByVal FabrNr As String = "")
 
         Try
@@ -274,9 +273,9 @@ Public Class LiftMaengel
             termin.ErledigungsDT = If(ErledDate.HasValue, ErledDate.Value.ToString("yyyyMMddHHmmss"), String.Empty)
             termin.Datum1 = If(DatumZusatz.HasValue, DatumZusatz.Value.ToString("yyyyMMddHHmmss"), String.Empty)
 
-            ISH.BLL.FMTerminLayer.HandleTerminEvent(m_datasource, termin, LROOESecurityProvider.CurrentUser.ID)
+            ISH.BLL.FMTerminLayer.HandleTerminEvent(DataSource, termin, LROOESecurityProvider.CurrentUser.ID)
 
-            ISH.BLL.FMTerminLayer.SaveDates(m_datasource, Bereich, TerKategorie, ID, LiegID _
+            ISH.BLL.FMTerminLayer.SaveDates(DataSource, Bereich, TerKategorie, ID, LiegID _
                          , ErinDate, DatumZusatz, ErledDate _
                          , 0, ISH.BLL.FMTerminLayer.IntervalEH.Tag _
                          , Tername, TerBeschreibung)
