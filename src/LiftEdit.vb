@@ -43,54 +43,26 @@ Partial Public Class LiftEdit
     Friend WithEvents lblPersonAdd As System.Windows.Forms.LinkLabel
 
 #Region "Variables"
-    ''' <summary>
-    ''' Handlers use the standard EventHandler signature of sender and EventArgs. Nothing is passed
-    ''' beyond an empty EventArgs, so subscribers must read any state from the sender.
-    ''' </summary>
     Public Event editfinalized As EventHandler
     Private m_DataSource As ISHDataSource
     Private m_SecPolicy As LROOESecurityPolicy
-    ''' <summary>
-    ''' An enum field starts at the member whose value is 0 until it is assigned.
-    ''' </summary>
     Private m_liftmode As ModeEnum
 
-    ''' <summary>
-    ''' Starts as 0 until it is assigned.
-    ''' </summary>
     Private m_autoId As Integer
 
     Private m_LiegInfo As String
 
     Private m_ExternalAction As ISH.BLL.Persons.PersonSelector.ExternalActions
 
-    ''' <summary>
-    ''' Dim at class level declares a Private field, the same as its Private neighbours.
-    ''' </summary>
     Dim m_dt As DataTable
     Private Const SepPNR As String = ";"
-    ''' <summary>
-    ''' Public constants are compiled into the assemblies that reference them, so changing this
-    ''' value only takes effect in those assemblies after they are rebuilt.
-    ''' </summary>
     Public Const ProvidedName As String = "Aufzugsmanagement"
-    ''' <summary>
-    ''' MM is the month and mm would be minutes. The dashes are literal characters, not the
-    ''' culture's date separator. Day 5 of month 3 in a four-digit year comes out as 05-03 followed
-    ''' by the year, with day and month always two digits.
-    ''' </summary>
     Public Const DateTimeFormatStr As String = "dd-MM-yyyy"
-    ''' <summary>
-    ''' Starts as False.
-    ''' </summary>
     Private ErrSaving As Boolean
 
 
     Private m_DocCatID As Integer
     Private m_DocWID As Integer
-    ''' <summary>
-    ''' String fields start as Nothing, not as an empty string, until they are assigned.
-    ''' </summary>
     Private m_LiegID As String
 
     Private m_PluginManager As ISH.PlugInLib.PlugInManager
